@@ -1,0 +1,121 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class AnimEditor
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim ColorsArray1 As TheArray = New My_GALDAVO_CharmBar_Customizer.TheArray()
+        Dim ColorsArray2 As TheArray = New My_GALDAVO_CharmBar_Customizer.TheArray()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(AnimEditor))
+        Me.FastColoredTextBox1 = New My_GALDAVO_CharmBar_Customizer.FastColoredTextBoxNS.FastColoredTextBox()
+        Me.GLabel7 = New My_GALDAVO_CharmBar_Customizer.GLabel()
+        Me.GLabel4 = New My_GALDAVO_CharmBar_Customizer.GLabel()
+        Me.SuspendLayout()
+        '
+        'FastColoredTextBox1
+        '
+        Me.FastColoredTextBox1.AutoScrollMinSize = New System.Drawing.Size(25, 15)
+        Me.FastColoredTextBox1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.FastColoredTextBox1.CommentPrefix = Nothing
+        Me.FastColoredTextBox1.CurrentLineColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.FastColoredTextBox1.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.FastColoredTextBox1.Language = My_GALDAVO_CharmBar_Customizer.FastColoredTextBoxNS.Language.XML
+        Me.FastColoredTextBox1.LeftBracket = Global.Microsoft.VisualBasic.ChrW(60)
+        Me.FastColoredTextBox1.LeftBracket2 = Global.Microsoft.VisualBasic.ChrW(40)
+        Me.FastColoredTextBox1.Location = New System.Drawing.Point(6, 71)
+        Me.FastColoredTextBox1.Name = "FastColoredTextBox1"
+        Me.FastColoredTextBox1.RightBracket = Global.Microsoft.VisualBasic.ChrW(62)
+        Me.FastColoredTextBox1.RightBracket2 = Global.Microsoft.VisualBasic.ChrW(41)
+        Me.FastColoredTextBox1.SelectionColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.FastColoredTextBox1.Size = New System.Drawing.Size(772, 432)
+        Me.FastColoredTextBox1.TabIndex = 1
+        '
+        'GLabel7
+        '
+        Me.GLabel7.BackColor = System.Drawing.Color.Transparent
+        Me.GLabel7.Box = True
+        Me.GLabel7.BoxColor = System.Drawing.Color.White
+        Me.GLabel7.BoxWidth = 1.0!
+        Me.GLabel7.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.GLabel7.Draw = My_GALDAVO_CharmBar_Customizer.GLabel.DrawStyle.Gradient
+        Me.GLabel7.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.BackwardDiagonal
+        Me.GLabel7.Font = New System.Drawing.Font("Ubuntu", 14.25!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GLabel7.ForeColor = System.Drawing.Color.MediumBlue
+        ColorsArray1.Colors = New System.Drawing.Color() {System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer)), System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer)), System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))}
+        ColorsArray1.Nodes = New Single(2) {0!, 0.5!, 1.0!}
+        Me.GLabel7.Gradient = ColorsArray1
+        Me.GLabel7.Imageloc = 12
+        Me.GLabel7.ImageColor = System.Drawing.Color.White
+        Me.GLabel7.Location = New System.Drawing.Point(248, 509)
+        Me.GLabel7.MouseOverEffect = True
+        Me.GLabel7.NormalBoxColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.GLabel7.Name = "GLabel7"
+        Me.GLabel7.Radius = 25
+        Me.GLabel7.Size = New System.Drawing.Size(284, 46)
+        Me.GLabel7.TabIndex = 54
+        Me.GLabel7.Text = "SAVE THIS ANIM"
+        Me.GLabel7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'GLabel4
+        '
+        Me.GLabel4.BackColor = System.Drawing.Color.Transparent
+        Me.GLabel4.BoxWidth = 1.0!
+        Me.GLabel4.Dock = System.Windows.Forms.DockStyle.Top
+        Me.GLabel4.Draw = My_GALDAVO_CharmBar_Customizer.GLabel.DrawStyle.Gradient
+        Me.GLabel4.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.BackwardDiagonal
+        Me.GLabel4.Font = New System.Drawing.Font("Ubuntu", 32.25!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GLabel4.ForeColor = System.Drawing.Color.MediumBlue
+        ColorsArray2.Colors = New System.Drawing.Color() {System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(255, Byte), Integer)), System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer)), System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))}
+        ColorsArray2.Nodes = New Single(2) {0!, 0.5!, 1.0!}
+        Me.GLabel4.Gradient = ColorsArray2
+        Me.GLabel4.Imageloc = 18
+        Me.GLabel4.ImageColor = System.Drawing.Color.White
+        Me.GLabel4.Location = New System.Drawing.Point(0, 0)
+        Me.GLabel4.MouseOverEffect = False
+        Me.GLabel4.Name = "GLabel4"
+        Me.GLabel4.Radius = 25
+        Me.GLabel4.Size = New System.Drawing.Size(784, 68)
+        Me.GLabel4.TabIndex = 58
+        Me.GLabel4.Text = "SAVE ANIM"
+        Me.GLabel4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'AnimEditor
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.Black
+        Me.ClientSize = New System.Drawing.Size(784, 561)
+        Me.Controls.Add(Me.GLabel4)
+        Me.Controls.Add(Me.FastColoredTextBox1)
+        Me.Controls.Add(Me.GLabel7)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.Fixed3D
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.MaximizeBox = False
+        Me.Name = "AnimEditor"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "SAVE ANIM"
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents FastColoredTextBox1 As My_GALDAVO_CharmBar_Customizer.FastColoredTextBoxNS.FastColoredTextBox
+    Friend WithEvents GLabel7 As My_GALDAVO_CharmBar_Customizer.GLabel
+    Friend WithEvents GLabel4 As My_GALDAVO_CharmBar_Customizer.GLabel
+End Class
