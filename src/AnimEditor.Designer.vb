@@ -22,12 +22,12 @@ Partial Class AnimEditor
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Dim ColorsArray1 As TheArray = New My_GALDAVO_CharmBar_Customizer.TheArray()
-        Dim ColorsArray2 As TheArray = New My_GALDAVO_CharmBar_Customizer.TheArray()
+        Dim ColorsArray1 As Blend = New My_GALDAVO_CharmBar_Customizer.Blend()
+        Dim ColorsArray2 As Blend = New My_GALDAVO_CharmBar_Customizer.Blend()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(AnimEditor))
         Me.FastColoredTextBox1 = New My_GALDAVO_CharmBar_Customizer.FastColoredTextBoxNS.FastColoredTextBox()
-        Me.GLabel7 = New My_GALDAVO_CharmBar_Customizer.GLabel()
-        Me.GLabel4 = New My_GALDAVO_CharmBar_Customizer.GLabel()
+        Me.GLabel7 = New My_GALDAVO_CharmBar_Customizer.CuteButton()
+        Me.GLabel4 = New My_GALDAVO_CharmBar_Customizer.CuteButton()
         Me.SuspendLayout()
         '
         'FastColoredTextBox1
@@ -51,24 +51,24 @@ Partial Class AnimEditor
         'GLabel7
         '
         Me.GLabel7.BackColor = System.Drawing.Color.Transparent
-        Me.GLabel7.Box = True
-        Me.GLabel7.BoxColor = System.Drawing.Color.White
-        Me.GLabel7.BoxWidth = 1.0!
+        Me.GLabel7.ShowBorder = True
+        Me.GLabel7.BorderColor = System.Drawing.Color.White
+        Me.GLabel7.Bend = 1.0!
         Me.GLabel7.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.GLabel7.Draw = My_GALDAVO_CharmBar_Customizer.GLabel.DrawStyle.Gradient
+        Me.GLabel7.BlendType = My_GALDAVO_CharmBar_Customizer.CuteButton.BlendTypes.Linear
         Me.GLabel7.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.BackwardDiagonal
         Me.GLabel7.Font = New System.Drawing.Font("Ubuntu", 14.25!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GLabel7.ForeColor = System.Drawing.Color.MediumBlue
         ColorsArray1.Colors = New System.Drawing.Color() {System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer)), System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer)), System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))}
-        ColorsArray1.Nodes = New Single(2) {0!, 0.5!, 1.0!}
-        Me.GLabel7.Gradient = ColorsArray1
-        Me.GLabel7.Imageloc = 12
-        Me.GLabel7.ImageColor = System.Drawing.Color.White
+        ColorsArray1.Positions = New Single(2) {0!, 0.5!, 1.0!}
+        Me.GLabel7.ColorFill = ColorsArray1
+        Me.GLabel7.ShadowDepth = 12
+        Me.GLabel7.ShadowColor = System.Drawing.Color.White
         Me.GLabel7.Location = New System.Drawing.Point(248, 509)
-        Me.GLabel7.MouseOverEffect = True
-        Me.GLabel7.NormalBoxColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.GLabel7.Glow = True
+        Me.GLabel7.GlowColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.GLabel7.Name = "GLabel7"
-        Me.GLabel7.Radius = 25
+        Me.GLabel7.Rounding = 25
         Me.GLabel7.Size = New System.Drawing.Size(284, 46)
         Me.GLabel7.TabIndex = 54
         Me.GLabel7.Text = "SAVE THIS ANIM"
@@ -77,21 +77,21 @@ Partial Class AnimEditor
         'GLabel4
         '
         Me.GLabel4.BackColor = System.Drawing.Color.Transparent
-        Me.GLabel4.BoxWidth = 1.0!
+        Me.GLabel4.Bend = 1.0!
         Me.GLabel4.Dock = System.Windows.Forms.DockStyle.Top
-        Me.GLabel4.Draw = My_GALDAVO_CharmBar_Customizer.GLabel.DrawStyle.Gradient
+        Me.GLabel4.BlendType = My_GALDAVO_CharmBar_Customizer.CuteButton.BlendTypes.Linear
         Me.GLabel4.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.BackwardDiagonal
         Me.GLabel4.Font = New System.Drawing.Font("Ubuntu", 32.25!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GLabel4.ForeColor = System.Drawing.Color.MediumBlue
         ColorsArray2.Colors = New System.Drawing.Color() {System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(255, Byte), Integer)), System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer)), System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))}
-        ColorsArray2.Nodes = New Single(2) {0!, 0.5!, 1.0!}
-        Me.GLabel4.Gradient = ColorsArray2
-        Me.GLabel4.Imageloc = 18
-        Me.GLabel4.ImageColor = System.Drawing.Color.White
+        ColorsArray2.Positions = New Single(2) {0!, 0.5!, 1.0!}
+        Me.GLabel4.ColorFill = ColorsArray2
+        Me.GLabel4.ShadowDepth = 18
+        Me.GLabel4.ShadowColor = System.Drawing.Color.White
         Me.GLabel4.Location = New System.Drawing.Point(0, 0)
-        Me.GLabel4.MouseOverEffect = False
+        Me.GLabel4.Glow = False
         Me.GLabel4.Name = "GLabel4"
-        Me.GLabel4.Radius = 25
+        Me.GLabel4.Rounding = 25
         Me.GLabel4.Size = New System.Drawing.Size(784, 68)
         Me.GLabel4.TabIndex = 58
         Me.GLabel4.Text = "SAVE ANIM"
@@ -116,6 +116,6 @@ Partial Class AnimEditor
 
     End Sub
     Friend WithEvents FastColoredTextBox1 As My_GALDAVO_CharmBar_Customizer.FastColoredTextBoxNS.FastColoredTextBox
-    Friend WithEvents GLabel7 As My_GALDAVO_CharmBar_Customizer.GLabel
-    Friend WithEvents GLabel4 As My_GALDAVO_CharmBar_Customizer.GLabel
+    Friend WithEvents GLabel7 As My_GALDAVO_CharmBar_Customizer.CuteButton
+    Friend WithEvents GLabel4 As My_GALDAVO_CharmBar_Customizer.CuteButton
 End Class

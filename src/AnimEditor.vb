@@ -30,14 +30,14 @@ Public Class AnimEditor
     End Sub
 
     Private Sub AnimEditor_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        If MARGINS.isEnabled Then
-            MARGINS.SetFormMargins(Me.Handle, New MARGINS.FormMargins(FastColoredTextBox1.Left + 1, FastColoredTextBox1.Top, Me.ClientRectangle.Width - FastColoredTextBox1.Right + 1, Me.ClientRectangle.Height - FastColoredTextBox1.Bottom + 1))
+        If BorderStyles.IsAtLeastWin10_1703() Then
+            BorderStyles.Win10SetBorderStyle(Me.Handle, New BorderStyles.WinBorderStyle(FastColoredTextBox1.Left + 1, FastColoredTextBox1.Top, Me.ClientRectangle.Width - FastColoredTextBox1.Right + 1, Me.ClientRectangle.Height - FastColoredTextBox1.Bottom + 1))
         End If
         If Form1.UIfile <> String.Empty And File.Exists(Form1.UIfile) Then
             FastColoredTextBox1.Text = File.ReadAllText(Form1.UIfile)
             File.WriteAllText(NEWUIFILE, FastColoredTextBox1.Text)
         Else
-            Dim GALDAVOSys As New ImageBuilder(New ResourceId("GALDAVO System"), New ResourceId(7001UI), CUShort(1033))
+            Dim GALDAVOSys As New ResourceEntry(New ResourceName("GALDAVO System"), New ResourceName(7001UI), CUShort(1033))
             GALDAVOSys.Make(UITEMP2)
             File.WriteAllBytes(NEWUIFILE, GALDAVOSys.GetBytes)
             FastColoredTextBox1.Text = File.ReadAllText(NEWUIFILE)

@@ -2,7 +2,6 @@ Imports System.IO
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Dim debugDirectory As String
     Dim verstring As String
 
     ''' <summary>
@@ -21,11 +20,13 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Form1_FormClosed(sender As System.Object, e As System.EventArgs) Handles Me.FormClosed
-        ' Uses the same debugDirectory as the restore in Form1_Load.
-        ConfigBackup.RestoreThemeSettings(debugDirectory)
+        ' Uses the same TempFolder as the restore in Form1_Load.
+        ConfigBackup.RestoreThemeSettings(TempFolder)
     End Sub
 
     Private Sub Form1_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        verstring = AppPath & "\Version.txt"
+        Directory.CreateDirectory(TempFolder)
         ' The build check runs first; the version file is checked only on build 8170 or later.
         If System.Environment.OSVersion.Version.Build < 8170 Then
             MsgBox("Please install Windows 10 RTM before using this program. " _
@@ -36,7 +37,7 @@ Partial Public Class Form1
             Me.Close()
         End If
 
-        ConfigBackup.RestoreThemeSettings(debugDirectory)
+        ConfigBackup.RestoreThemeSettings(TempFolder)
         ConfigListViewBorder(False)
         If BorderStyles.IsAtLeastWin10_1703() Then
             ' Same margins as in ListView1_ItemSelectionChanged; change both together.

@@ -12,11 +12,11 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Writes the user's images and UI file into a copy of the first resource file, then patches
-    ''' hex entries from ListBox into a copy of the second file. It stores the four key options in
+    ''' hex entries from ListView1 into a copy of the second file. It stores the four key options in
     ''' the registry, packs both copies and restarts through the launcher. Every stage swallows its
     ''' own errors, so one failing stage never stops the later ones.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CuteButton7.Click
         ' The form stays disabled for the whole run because Application.DoEvents below pumps
         ' messages, and a second click would otherwise start the handler again mid-run.
         Me.Enabled = False
@@ -43,16 +43,16 @@ Partial Public Class Form1
         Form7.ProgressBar1.Value += 1
         Application.DoEvents()
         Try
-            Dim WCPuploadfilenam As String = FO4path + "\CharmBar_" + "GALDAVO_Upload_" + Now.TimeOfDay.ToString.Replace(",", String.Empty).Replace(".", String.Empty) + ".zip"
+            Dim WCPuploadfilenam As String = TempFolder + "\CharmBar_" + "GALDAVO_Upload_" + Now.TimeOfDay.ToString.Replace(",", String.Empty).Replace(".", String.Empty) + ".zip"
             ' The backup is made only once, so .backup keeps the file as it was before the first
             ' customisation. It is never overwritten by later runs.
             If Not File.Exists(CBconfig2 + ".backup") = True Then
                 File.Copy(CBconfig2, CBconfig2 + ".backup")
             End If
             ' All edits go into this timestamped copy. CBconfig2 itself is touched only by
-            ' CompressDirectory at the end of this block.
+            ' FileHelper.ReplaceFile at the end of this block.
             File.Copy(CBconfig2, WCPuploadfilenam)
-            Dim WCPuploadfilefolder As String = FO4path + "\CharmBar_" + "GALDAVO_Upload_" + Now.TimeOfDay.ToString.Replace(",", String.Empty).Replace(".", String.Empty) + ""
+            Dim WCPuploadfilefolder As String = TempFolder + "\CharmBar_" + "GALDAVO_Upload_" + Now.TimeOfDay.ToString.Replace(",", String.Empty).Replace(".", String.Empty) + ""
 
             ' Resource type "bsaLOC" with language 1033 (en-US). The three sizes of this image go
             ' to CBiconID, CBiconID - 1 and CBiconID - 2, for 86, 67 and 48 pixels.
@@ -581,7 +581,7 @@ Partial Public Class Form1
 
             ' Reached only if nothing above threw outside the inner Try blocks. A failure at
             ' File.Copy, for example, skips straight to the Catch, and nothing is packed.
-            CompressDirectory(CBconfig2, WCPuploadfilenam, FO4path, "")
+            FileHelper.ReplaceFile(CBconfig2, WCPuploadfilenam, TempFolder, "")
             Form7.ProgressBar1.Value += 1
             Application.DoEvents()
 
@@ -589,7 +589,7 @@ Partial Public Class Form1
         End Try
 
         Try
-            Dim temp As String = FO4path + "\CharmBar_Temp_" + Now.TimeOfDay.ToString.Replace(",", String.Empty).Replace(".", String.Empty) + ".zip"
+            Dim temp As String = TempFolder + "\CharmBar_Temp_" + Now.TimeOfDay.ToString.Replace(",", String.Empty).Replace(".", String.Empty) + ".zip"
             ' The once-only backup rule applies to the second file too.
             If Not File.Exists(CBconfig3 + ".backup") = True Then
                 File.Copy(CBconfig3, CBconfig3 + ".backup")
@@ -600,7 +600,7 @@ Partial Public Class Form1
             ' myhex is 16 × 8 = 128 characters, or 64 bytes. Values that give other lengths
             ' shorten the string and shift every later entry's offset.
             For i = 190 To 205 Step 1
-                Dim tstring As String = Convert.ToString(BCdbAPIhexcheck(My.Computer.Registry.GetValue("SOFTWARE\WOW6432Node\Bethesda Softworks\Fallout4", "", 0), i, True), 16)
+                Dim tstring As String = Convert.ToString(BCdbAPIhexcheck(My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\WOW6432Node\Bethesda Softworks\Fallout4", "", 0), i, True), 16)
                 If tstring.Length = 8 Then
                     ' Convert.ToString(value, 16) gives lower-case hex without leading zeros. An
                     ' 8-digit value is reversed byte by byte, so 0x1A2B3C4D becomes "4d3c2b1a".
@@ -628,7 +628,7 @@ Partial Public Class Form1
             ' give a fraction.
             Dim oldhex As String = BCAPIDatabase.HEXReader(BCAPIDatabase.backuphexformated(myhex), myhex.Length / 2 - 1)
             Dim editedhex = myhex
-            For Each item As ListViewItem In ListBox.Items
+            For Each item As ListViewItem In ListView1.Items
                 ' SubItems(5) holds an entry index from 190 to 205, and each entry takes 8 hex
                 ' characters, so the offset is (index - 190) * 8. For example, index 193 replaces
                 ' characters 24 to 31 with SubItems(3) followed by SubItems(4). An index outside
@@ -646,10 +646,10 @@ Partial Public Class Form1
             ' the handler anyway.
             myhex = Nothing
             editedhex = Nothing
-            ' Closed before CheckBSA and CompressDirectory, which both work on temp.
+            ' Closed before CheckBSA and FileHelper.ReplaceFile, which both work on temp.
             BCAPIDatabase.FClose()
             PackBSA.CheckBSA(temp)
-            CompressDirectory(CBconfig3, temp, FO4path, "")
+            FileHelper.ReplaceFile(CBconfig3, temp, TempFolder, "")
         Catch ex As Exception
         End Try
 
@@ -662,17 +662,17 @@ Partial Public Class Form1
         Try
             ' CheckState is stored as a DWORD: 0 for Unchecked, 1 for Checked and 2 for
             ' Indeterminate.
-            My.Computer.Registry.SetValue("SOFTWARE\Bethesda Softworks\Fallout4", "CharmBar_Inventory_Key", CInt(F4Inventory.CheckState), RegistryValueKind.DWord)
-            My.Computer.Registry.SetValue("SOFTWARE\Bethesda Softworks\Fallout4", "CharmBar_RC_Key", CInt(F4RC.CheckState), RegistryValueKind.DWord)
-            My.Computer.Registry.SetValue("SOFTWARE\Bethesda Softworks\Fallout4", "CharmBar_Editbar_Key", CInt(F4editbarkey.CheckState), RegistryValueKind.DWord)
-            My.Computer.Registry.SetValue("SOFTWARE\Bethesda Softworks\Fallout4", "CharmBar_Quits_Key", CInt(F4quitsmenu.CheckState), RegistryValueKind.DWord)
+            My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\Bethesda Softworks\Fallout4", "CharmBar_Inventory_Key", CInt(CheckBox1.CheckState), RegistryValueKind.DWord)
+            My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\Bethesda Softworks\Fallout4", "CharmBar_RC_Key", CInt(CheckBox2.CheckState), RegistryValueKind.DWord)
+            My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\Bethesda Softworks\Fallout4", "CharmBar_Editbar_Key", CInt(CheckBox3.CheckState), RegistryValueKind.DWord)
+            My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\Bethesda Softworks\Fallout4", "CharmBar_Quits_Key", CInt(CheckBox4.CheckState), RegistryValueKind.DWord)
         Catch ex As Exception
         End Try
 
         ' The launcher starts before CBbackup so the backup runs while it loads.
-        Process.Start(Fallout4Launcherlocation + "\Fallout4Launcher.exe")
+        Process.Start(EnvPath + "\Fallout4Launcher.exe")
         Application.DoEvents()
-        CBbackup(FO4path)
+        CBbackup(TempFolder)
         Form7.ProgressBar1.Value += 1
         Application.DoEvents()
         ' Gives the launcher 500 ms to bring up a Fallout4 process before checking.
@@ -685,26 +685,26 @@ Partial Public Class Form1
         ' If no Fallout4 process is found after the wait, the plain launcher is started a second
         ' time.
         If CheckAA = True Then
-            Process.Start(Fallout4Launcherlocation + "\Fallout4Launcher.exe")
+            Process.Start(EnvPath + "\Fallout4Launcher.exe")
             System.Threading.Thread.Sleep(500)
         End If
         CheckAA = True
         ' This launch always happens with the "Upload CharmBar" argument, whatever the earlier
         ' checks found.
-        Process.Start(Fallout4Launcherlocation + "\Fallout4Launcher.exe", "Upload CharmBar")
+        Process.Start(EnvPath + "\Fallout4Launcher.exe", "Upload CharmBar")
         ' This check runs straight after the start, with no wait.
         For Each proc As Process In Process.GetProcessesByName("Fallout4")
             CheckAA = False
             Exit For
         Next
         If CheckAA = True Then
-            Process.Start(Fallout4Launcherlocation + "\Fallout4Launcher.exe")
+            Process.Start(EnvPath + "\Fallout4Launcher.exe")
         End If
         ' Reached even when every stage above failed, because each stage swallowed its errors.
         Form7.Button1.Visible = True
         Form7.ProgressBar1.Visible = False
-        CBbackup(FO4path)
-        CBListBoxReset()
+        CBbackup(TempFolder)
+        RefreshState()
         ' Reverses the disable at the top of the handler. Anything that throws outside a Try skips
         ' this, and the form stays disabled.
         Me.Enabled = True

@@ -5,7 +5,7 @@ Partial Class Form1
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponent() Handles Me.Scroll
+    Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Dim Blend6 As Blend = New Blend()
         Dim Blend7 As Blend = New Blend()
