@@ -1,0 +1,6 @@
+Module NativeMethods
+
+    <DllImport("kernel32.dll", SetLastError:=True)>
+    Public Function TerminateProcess(hProcess As IntPtr, uExitCode As UInteger) As Boolean
+    End Function
+End Module
