@@ -3,7 +3,7 @@ Public Class AnimEditor
     Dim CHARMBAR As String = My.Application.Info.DirectoryPath
     Dim WCPDIR As String = My.Application.GetEnvironmentVariable("ProgramFiles")
     ''' <summary>
-    ''' File.WriteAllText does not create folders, so this directory must exist before Load writes
+    ''' File.WriteAllText does not create folders, so Load creates this directory before it writes
     ''' NEWUIFILE.
     ''' </summary>
     Dim PROGDATA As String = My.Computer.FileSystem.SpecialDirectories.Temp & "\MyGALDAVOCharmBarCZ"
@@ -33,6 +33,7 @@ Public Class AnimEditor
         If BorderStyles.IsAtLeastWin10_1703() Then
             BorderStyles.Win10SetBorderStyle(Me.Handle, New BorderStyles.WinBorderStyle(FastColoredTextBox1.Left + 1, FastColoredTextBox1.Top, Me.ClientRectangle.Width - FastColoredTextBox1.Right + 1, Me.ClientRectangle.Height - FastColoredTextBox1.Bottom + 1))
         End If
+        Directory.CreateDirectory(PROGDATA)
         If Form1.UIfile <> String.Empty And File.Exists(Form1.UIfile) Then
             FastColoredTextBox1.Text = File.ReadAllText(Form1.UIfile)
             File.WriteAllText(NEWUIFILE, FastColoredTextBox1.Text)
