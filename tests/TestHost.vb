@@ -1,6 +1,7 @@
 ''' <summary>What the tests share: a fresh game folder, the program's own forms, clicks.</summary>
 Module TestHost
     Friend Const OptionsKey As String = "HKEY_CURRENT_USER\SOFTWARE\Bethesda Softworks\Fallout4"
+    Private ReadOnly OptionNames As String() = {"CharmBar_Inventory_Key", "CharmBar_RC_Key", "CharmBar_Editbar_Key", "CharmBar_Quits_Key"}
 
     ''' <summary>The program's TempFolder, where it keeps its copies and the options' backup.</summary>
     Friend ReadOnly ProgramTemp As String = Path.GetTempPath().TrimEnd("/"c) & "S1874823763"
@@ -41,14 +42,13 @@ Module TestHost
     End Sub
 
     Sub SetOptions(ParamArray values As Integer())
-        Dim names As String() = {"CharmBar_Inventory_Key", "CharmBar_RC_Key", "CharmBar_Editbar_Key", "CharmBar_Quits_Key"}
         For i As Integer = 0 To 3
-            Registry.SetValue(OptionsKey, names(i), values(i), RegistryValueKind.DWord)
+            Registry.SetValue(OptionsKey, OptionNames(i), values(i), RegistryValueKind.DWord)
         Next
     End Sub
 
     Function Options() As Integer()
-        Return {"CharmBar_Inventory_Key", "CharmBar_RC_Key", "CharmBar_Editbar_Key", "CharmBar_Quits_Key"}.Select(Function(name) CInt(Registry.GetValue(OptionsKey, name, -1))).ToArray()
+        Return OptionNames.Select(Function(name) CInt(Registry.GetValue(OptionsKey, name, -1))).ToArray()
     End Function
 
     ''' <summary>The lines the launcher stand-in has written so far, after a moment for it to start.</summary>

@@ -1,6 +1,5 @@
 ' Stand-in for the game's launcher, which the program starts. It starts no game: it adds a line
 ' to launcher.log beside itself, naming the file it was started as and the arguments it got.
-Imports System.IO
 
 Module Program
     Sub Main(args As String())
