@@ -5,7 +5,5 @@ set -e
 cd "$(dirname "$0")"
 ./build.sh
 app=$PWD/src/bin/Debug/net48
-rm -rf out/host
-stubs/make-host.sh out/host out/launcher/Fallout4Launcher.exe
 export S1874823776=$PWD/out/host/ ProgramFiles=$app MONO_IOMAP=all
 LD_PRELOAD=$PWD/out/uname10.so exec mono "$app/MyGALDAVOCharmBarCustomizer.exe"

@@ -22,6 +22,13 @@ Public Class ApplyUninstallTests
         Return main
     End Function
 
+    ''' <summary>What CBconfig2 holds as resource bsaEN/7001/1033.</summary>
+    Private Function UiInConfig2() As Byte()
+        Dim ui As New ResourceEntry(New ResourceName("bsaEN"), New ResourceName(7001), 1033)
+        ui.Make(host & "S1874823777")
+        Return ui.GetBytes()
+    End Function
+
     <Fact>
     Public Sub ApplyWritesTheUiFileTheListAndTheOptions()
         ' The game's table: 206 entries, of which 190 to 205 are the ones CBconfig3 holds.
@@ -32,9 +39,7 @@ Public Class ApplyUninstallTests
         Registry.LocalMachine.CreateSubKey(TableKey).SetValue("", table, RegistryValueKind.Binary)
         Dim main As Form1 = Apply()
 
-        Dim ui As New ResourceEntry(New ResourceName("bsaEN"), New ResourceName(7001), 1033)
-        ui.Make(host & "S1874823777")
-        Assert.Equal(IO.File.ReadAllBytes(uiFile), ui.GetBytes())
+        Assert.Equal(IO.File.ReadAllBytes(uiFile), UiInConfig2())
         Assert.Equal("00A1000100A2000200A3000300A4000414203040", BitConverter.ToString(IO.File.ReadAllBytes(host & "S1874823667"), 4, 20).Replace("-", ""))
         Assert.True(IO.File.Exists(host & "S1874823777.backup") AndAlso IO.File.Exists(host & "S1874823667.backup"))
         Assert.Equal({1, 0, 1, 0}, Options())
@@ -53,9 +58,7 @@ Public Class ApplyUninstallTests
         Dim before As Byte() = IO.File.ReadAllBytes(host & "S1874823667")
         Apply()
         Assert.Equal(before, IO.File.ReadAllBytes(host & "S1874823667"))
-        Dim ui As New ResourceEntry(New ResourceName("bsaEN"), New ResourceName(7001), 1033)
-        ui.Make(host & "S1874823777")
-        Assert.Equal(IO.File.ReadAllBytes(uiFile), ui.GetBytes())
+        Assert.Equal(IO.File.ReadAllBytes(uiFile), UiInConfig2())
         Assert.Equal({1, 0, 1, 0}, Options())
     End Sub
 
