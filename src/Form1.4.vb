@@ -53,6 +53,7 @@ Partial Public Class Form1
             ' FileHelper.ReplaceFile at the end of this block.
             File.Copy(CBconfig2, WCPuploadfilenam)
             Dim WCPuploadfilefolder As String = TempFolder + "\CharmBar_" + "GALDAVO_Upload_" + Now.TimeOfDay.ToString.Replace(",", String.Empty).Replace(".", String.Empty) + ""
+            Directory.CreateDirectory(WCPuploadfilefolder)
 
             ' Resource type "bsaLOC" with language 1033 (en-US). The three sizes of this image go
             ' to CBiconID, CBiconID - 1 and CBiconID - 2, for 86, 67 and 48 pixels.
@@ -169,8 +170,8 @@ Partial Public Class Form1
             If File.Exists(CBeditbarnormal) = True Then
                 Try
                     Workshop6 = New ResourceEntry(New ResourceName("bsaLOC"), New ResourceName(7301), 1033)
-                    ResizeImage(FromFile(CBeditbarnormal), 86, 86, False).Save(CBeditbarnormal + "\86x86.png", System.Drawing.Imaging.ImageFormat.Png)
-                    Workshop6.SetData(File.ReadAllBytes(CBeditbarnormal + "\86x86.png"))
+                    ResizeImage(FromFile(CBeditbarnormal), 86, 86, False).Save(WCPuploadfilefolder + "\86x86.png", System.Drawing.Imaging.ImageFormat.Png)
+                    Workshop6.SetData(File.ReadAllBytes(WCPuploadfilefolder + "\86x86.png"))
                     Workshop6.SetName(New ResourceName(7301))
                     Workshop6.SaveTo(WCPuploadfilenam)
                     Form7.ProgressBar1.Value += 1
@@ -179,8 +180,8 @@ Partial Public Class Form1
                 End Try
                 Try
                     Workshop6 = New ResourceEntry(New ResourceName("bsaLOC"), New ResourceName(7296), 1033)
-                    ResizeImage(FromFile(CBeditbarnormal), 67, 67, False).Save(CBeditbarnormal + "\67x67.png", System.Drawing.Imaging.ImageFormat.Png)
-                    Workshop6.SetData(File.ReadAllBytes(CBeditbarnormal + "\67x67.png"))
+                    ResizeImage(FromFile(CBeditbarnormal), 67, 67, False).Save(WCPuploadfilefolder + "\67x67.png", System.Drawing.Imaging.ImageFormat.Png)
+                    Workshop6.SetData(File.ReadAllBytes(WCPuploadfilefolder + "\67x67.png"))
                     Workshop6.SetName(New ResourceName(7296))
                     Workshop6.SaveTo(WCPuploadfilenam)
                     Form7.ProgressBar1.Value += 1
@@ -189,8 +190,8 @@ Partial Public Class Form1
                 End Try
                 Try
                     Workshop6 = New ResourceEntry(New ResourceName("bsaLOC"), New ResourceName(7291), 1033)
-                    ResizeImage(FromFile(CBeditbarnormal), 48, 48, False).Save(CBeditbarnormal + "\48x48.png", System.Drawing.Imaging.ImageFormat.Png)
-                    Workshop6.SetData(File.ReadAllBytes(CBeditbarnormal + "\48x48.png"))
+                    ResizeImage(FromFile(CBeditbarnormal), 48, 48, False).Save(WCPuploadfilefolder + "\48x48.png", System.Drawing.Imaging.ImageFormat.Png)
+                    Workshop6.SetData(File.ReadAllBytes(WCPuploadfilefolder + "\48x48.png"))
                     Workshop6.SetName(New ResourceName(7291))
                     Workshop6.SaveTo(WCPuploadfilenam)
                     Form7.ProgressBar1.Value += 1
@@ -202,8 +203,8 @@ Partial Public Class Form1
             If File.Exists(CBeditbargreen) = True Then
                 Try
                     Workshop6 = New ResourceEntry(New ResourceName("bsaLOC"), New ResourceName(7231), 1033)
-                    ResizeImage(FromFile(CBeditbargreen), 86, 86, False).Save(CBeditbargreen + "\86x86.png", System.Drawing.Imaging.ImageFormat.Png)
-                    Workshop6.SetData(File.ReadAllBytes(CBeditbargreen + "\86x86.png"))
+                    ResizeImage(FromFile(CBeditbargreen), 86, 86, False).Save(WCPuploadfilefolder + "\86x86.png", System.Drawing.Imaging.ImageFormat.Png)
+                    Workshop6.SetData(File.ReadAllBytes(WCPuploadfilefolder + "\86x86.png"))
                     Workshop6.SetName(New ResourceName(7231))
                     Workshop6.SaveTo(WCPuploadfilenam)
                     Form7.ProgressBar1.Value += 1
@@ -212,8 +213,8 @@ Partial Public Class Form1
                 End Try
                 Try
                     Workshop6 = New ResourceEntry(New ResourceName("bsaLOC"), New ResourceName(7226), 1033)
-                    ResizeImage(FromFile(CBeditbargreen), 67, 67, False).Save(CBeditbargreen + "\67x67.png", System.Drawing.Imaging.ImageFormat.Png)
-                    Workshop6.SetData(File.ReadAllBytes(CBeditbargreen + "\67x67.png"))
+                    ResizeImage(FromFile(CBeditbargreen), 67, 67, False).Save(WCPuploadfilefolder + "\67x67.png", System.Drawing.Imaging.ImageFormat.Png)
+                    Workshop6.SetData(File.ReadAllBytes(WCPuploadfilefolder + "\67x67.png"))
                     Workshop6.SetName(New ResourceName(7226))
                     Workshop6.SaveTo(WCPuploadfilenam)
                     Form7.ProgressBar1.Value += 1
@@ -222,8 +223,8 @@ Partial Public Class Form1
                 End Try
                 Try
                     Workshop6 = New ResourceEntry(New ResourceName("bsaLOC"), New ResourceName(7221), 1033)
-                    ResizeImage(FromFile(CBeditbargreen), 48, 48, False).Save(CBeditbargreen + "\48x48.png", System.Drawing.Imaging.ImageFormat.Png)
-                    Workshop6.SetData(File.ReadAllBytes(CBeditbargreen + "\48x48.png"))
+                    ResizeImage(FromFile(CBeditbargreen), 48, 48, False).Save(WCPuploadfilefolder + "\48x48.png", System.Drawing.Imaging.ImageFormat.Png)
+                    Workshop6.SetData(File.ReadAllBytes(WCPuploadfilefolder + "\48x48.png"))
                     Workshop6.SetName(New ResourceName(7221))
                     Workshop6.SaveTo(WCPuploadfilenam)
                     Form7.ProgressBar1.Value += 1
@@ -235,8 +236,8 @@ Partial Public Class Form1
             If File.Exists(CBeditbarorange) = True Then
                 Try
                     Workshop6 = New ResourceEntry(New ResourceName("bsaLOC"), New ResourceName(7271), 1033)
-                    ResizeImage(FromFile(CBeditbarorange), 86, 86, False).Save(CBeditbarorange + "\86x86.png", System.Drawing.Imaging.ImageFormat.Png)
-                    Workshop6.SetData(File.ReadAllBytes(CBeditbarorange + "\86x86.png"))
+                    ResizeImage(FromFile(CBeditbarorange), 86, 86, False).Save(WCPuploadfilefolder + "\86x86.png", System.Drawing.Imaging.ImageFormat.Png)
+                    Workshop6.SetData(File.ReadAllBytes(WCPuploadfilefolder + "\86x86.png"))
                     Workshop6.SetName(New ResourceName(7271))
                     Workshop6.SaveTo(WCPuploadfilenam)
                     Form7.ProgressBar1.Value += 1
@@ -245,8 +246,8 @@ Partial Public Class Form1
                 End Try
                 Try
                     Workshop6 = New ResourceEntry(New ResourceName("bsaLOC"), New ResourceName(7266), 1033)
-                    ResizeImage(FromFile(CBeditbarorange), 67, 67, False).Save(CBeditbarorange + "\67x67.png", System.Drawing.Imaging.ImageFormat.Png)
-                    Workshop6.SetData(File.ReadAllBytes(CBeditbarorange + "\67x67.png"))
+                    ResizeImage(FromFile(CBeditbarorange), 67, 67, False).Save(WCPuploadfilefolder + "\67x67.png", System.Drawing.Imaging.ImageFormat.Png)
+                    Workshop6.SetData(File.ReadAllBytes(WCPuploadfilefolder + "\67x67.png"))
                     Workshop6.SetName(New ResourceName(7266))
                     Workshop6.SaveTo(WCPuploadfilenam)
                     Form7.ProgressBar1.Value += 1
@@ -255,8 +256,8 @@ Partial Public Class Form1
                 End Try
                 Try
                     Workshop6 = New ResourceEntry(New ResourceName("bsaLOC"), New ResourceName(7261), 1033)
-                    ResizeImage(FromFile(CBeditbarorange), 48, 48, False).Save(CBeditbarorange + "\48x48.png", System.Drawing.Imaging.ImageFormat.Png)
-                    Workshop6.SetData(File.ReadAllBytes(CBeditbarorange + "\48x48.png"))
+                    ResizeImage(FromFile(CBeditbarorange), 48, 48, False).Save(WCPuploadfilefolder + "\48x48.png", System.Drawing.Imaging.ImageFormat.Png)
+                    Workshop6.SetData(File.ReadAllBytes(WCPuploadfilefolder + "\48x48.png"))
                     Workshop6.SetName(New ResourceName(7261))
                     Workshop6.SaveTo(WCPuploadfilenam)
                     Form7.ProgressBar1.Value += 1
@@ -268,8 +269,8 @@ Partial Public Class Form1
             If File.Exists(CBeditbarpurple) = True Then
                 Try
                     Workshop6 = New ResourceEntry(New ResourceName("bsaLOC"), New ResourceName(7303), 1033)
-                    ResizeImage(FromFile(CBeditbarpurple), 86, 86, False).Save(CBeditbarpurple + "\86x86.png", System.Drawing.Imaging.ImageFormat.Png)
-                    Workshop6.SetData(File.ReadAllBytes(CBeditbarpurple + "\86x86.png"))
+                    ResizeImage(FromFile(CBeditbarpurple), 86, 86, False).Save(WCPuploadfilefolder + "\86x86.png", System.Drawing.Imaging.ImageFormat.Png)
+                    Workshop6.SetData(File.ReadAllBytes(WCPuploadfilefolder + "\86x86.png"))
                     Workshop6.SetName(New ResourceName(7303))
                     Workshop6.SaveTo(WCPuploadfilenam)
                     Form7.ProgressBar1.Value += 1
@@ -278,8 +279,8 @@ Partial Public Class Form1
                 End Try
                 Try
                     Workshop6 = New ResourceEntry(New ResourceName("bsaLOC"), New ResourceName(7298), 1033)
-                    ResizeImage(FromFile(CBeditbarpurple), 67, 67, False).Save(CBeditbarpurple + "\67x67.png", System.Drawing.Imaging.ImageFormat.Png)
-                    Workshop6.SetData(File.ReadAllBytes(CBeditbarpurple + "\67x67.png"))
+                    ResizeImage(FromFile(CBeditbarpurple), 67, 67, False).Save(WCPuploadfilefolder + "\67x67.png", System.Drawing.Imaging.ImageFormat.Png)
+                    Workshop6.SetData(File.ReadAllBytes(WCPuploadfilefolder + "\67x67.png"))
                     Workshop6.SetName(New ResourceName(7298))
                     Workshop6.SaveTo(WCPuploadfilenam)
                     Form7.ProgressBar1.Value += 1
@@ -288,8 +289,8 @@ Partial Public Class Form1
                 End Try
                 Try
                     Workshop6 = New ResourceEntry(New ResourceName("bsaLOC"), New ResourceName(7293), 1033)
-                    ResizeImage(FromFile(CBeditbarpurple), 48, 48, False).Save(CBeditbarpurple + "\48x48.png", System.Drawing.Imaging.ImageFormat.Png)
-                    Workshop6.SetData(File.ReadAllBytes(CBeditbarpurple + "\48x48.png"))
+                    ResizeImage(FromFile(CBeditbarpurple), 48, 48, False).Save(WCPuploadfilefolder + "\48x48.png", System.Drawing.Imaging.ImageFormat.Png)
+                    Workshop6.SetData(File.ReadAllBytes(WCPuploadfilefolder + "\48x48.png"))
                     Workshop6.SetName(New ResourceName(7293))
                     Workshop6.SaveTo(WCPuploadfilenam)
                     Form7.ProgressBar1.Value += 1
@@ -301,8 +302,8 @@ Partial Public Class Form1
             If File.Exists(CBeditbarred) = True Then
                 Try
                     Workshop6 = New ResourceEntry(New ResourceName("bsaLOC"), New ResourceName(7233), 1033)
-                    ResizeImage(FromFile(CBeditbarred), 86, 86, False).Save(CBeditbarred + "\86x86.png", System.Drawing.Imaging.ImageFormat.Png)
-                    Workshop6.SetData(File.ReadAllBytes(CBeditbarred + "\86x86.png"))
+                    ResizeImage(FromFile(CBeditbarred), 86, 86, False).Save(WCPuploadfilefolder + "\86x86.png", System.Drawing.Imaging.ImageFormat.Png)
+                    Workshop6.SetData(File.ReadAllBytes(WCPuploadfilefolder + "\86x86.png"))
                     Workshop6.SetName(New ResourceName(7233))
                     Workshop6.SaveTo(WCPuploadfilenam)
                     Form7.ProgressBar1.Value += 1
@@ -311,8 +312,8 @@ Partial Public Class Form1
                 End Try
                 Try
                     Workshop6 = New ResourceEntry(New ResourceName("bsaLOC"), New ResourceName(7228), 1033)
-                    ResizeImage(FromFile(CBeditbarred), 67, 67, False).Save(CBeditbarred + "\67x67.png", System.Drawing.Imaging.ImageFormat.Png)
-                    Workshop6.SetData(File.ReadAllBytes(CBeditbarred + "\67x67.png"))
+                    ResizeImage(FromFile(CBeditbarred), 67, 67, False).Save(WCPuploadfilefolder + "\67x67.png", System.Drawing.Imaging.ImageFormat.Png)
+                    Workshop6.SetData(File.ReadAllBytes(WCPuploadfilefolder + "\67x67.png"))
                     Workshop6.SetName(New ResourceName(7228))
                     Workshop6.SaveTo(WCPuploadfilenam)
                     Form7.ProgressBar1.Value += 1
@@ -321,8 +322,8 @@ Partial Public Class Form1
                 End Try
                 Try
                     Workshop6 = New ResourceEntry(New ResourceName("bsaLOC"), New ResourceName(7223), 1033)
-                    ResizeImage(FromFile(CBeditbarred), 48, 48, False).Save(CBeditbarred + "\48x48.png", System.Drawing.Imaging.ImageFormat.Png)
-                    Workshop6.SetData(File.ReadAllBytes(CBeditbarred + "\48x48.png"))
+                    ResizeImage(FromFile(CBeditbarred), 48, 48, False).Save(WCPuploadfilefolder + "\48x48.png", System.Drawing.Imaging.ImageFormat.Png)
+                    Workshop6.SetData(File.ReadAllBytes(WCPuploadfilefolder + "\48x48.png"))
                     Workshop6.SetName(New ResourceName(7223))
                     Workshop6.SaveTo(WCPuploadfilenam)
                     Form7.ProgressBar1.Value += 1
@@ -334,8 +335,8 @@ Partial Public Class Form1
             If File.Exists(CBprofilebaritemnormal) = True Then
                 Try
                     Workshop6 = New ResourceEntry(New ResourceName("bsaLOC"), New ResourceName(7273), 1033)
-                    ResizeImage(FromFile(CBprofilebaritemnormal), 86, 86, False).Save(CBprofilebaritemnormal + "\86x86.png", System.Drawing.Imaging.ImageFormat.Png)
-                    Workshop6.SetData(File.ReadAllBytes(CBprofilebaritemnormal + "\86x86.png"))
+                    ResizeImage(FromFile(CBprofilebaritemnormal), 86, 86, False).Save(WCPuploadfilefolder + "\86x86.png", System.Drawing.Imaging.ImageFormat.Png)
+                    Workshop6.SetData(File.ReadAllBytes(WCPuploadfilefolder + "\86x86.png"))
                     Workshop6.SetName(New ResourceName(7273))
                     Workshop6.SaveTo(WCPuploadfilenam)
                     Form7.ProgressBar1.Value += 1
@@ -344,8 +345,8 @@ Partial Public Class Form1
                 End Try
                 Try
                     Workshop6 = New ResourceEntry(New ResourceName("bsaLOC"), New ResourceName(7268), 1033)
-                    ResizeImage(FromFile(CBprofilebaritemnormal), 67, 67, False).Save(CBprofilebaritemnormal + "\67x67.png", System.Drawing.Imaging.ImageFormat.Png)
-                    Workshop6.SetData(File.ReadAllBytes(CBprofilebaritemnormal + "\67x67.png"))
+                    ResizeImage(FromFile(CBprofilebaritemnormal), 67, 67, False).Save(WCPuploadfilefolder + "\67x67.png", System.Drawing.Imaging.ImageFormat.Png)
+                    Workshop6.SetData(File.ReadAllBytes(WCPuploadfilefolder + "\67x67.png"))
                     Workshop6.SetName(New ResourceName(7268))
                     Workshop6.SaveTo(WCPuploadfilenam)
                     Form7.ProgressBar1.Value += 1
@@ -354,8 +355,8 @@ Partial Public Class Form1
                 End Try
                 Try
                     Workshop6 = New ResourceEntry(New ResourceName("bsaLOC"), New ResourceName(7263), 1033)
-                    ResizeImage(FromFile(CBprofilebaritemnormal), 48, 48, False).Save(CBprofilebaritemnormal + "\48x48.png", System.Drawing.Imaging.ImageFormat.Png)
-                    Workshop6.SetData(File.ReadAllBytes(CBprofilebaritemnormal + "\48x48.png"))
+                    ResizeImage(FromFile(CBprofilebaritemnormal), 48, 48, False).Save(WCPuploadfilefolder + "\48x48.png", System.Drawing.Imaging.ImageFormat.Png)
+                    Workshop6.SetData(File.ReadAllBytes(WCPuploadfilefolder + "\48x48.png"))
                     Workshop6.SetName(New ResourceName(7263))
                     Workshop6.SaveTo(WCPuploadfilenam)
                     Form7.ProgressBar1.Value += 1
@@ -367,8 +368,8 @@ Partial Public Class Form1
             If File.Exists(CBprofilebaritemgreen) = True Then
                 Try
                     Workshop6 = New ResourceEntry(New ResourceName("bsaLOC"), New ResourceName(7300), 1033)
-                    ResizeImage(FromFile(CBprofilebaritemgreen), 86, 86, False).Save(CBprofilebaritemgreen + "\86x86.png", System.Drawing.Imaging.ImageFormat.Png)
-                    Workshop6.SetData(File.ReadAllBytes(CBprofilebaritemgreen + "\86x86.png"))
+                    ResizeImage(FromFile(CBprofilebaritemgreen), 86, 86, False).Save(WCPuploadfilefolder + "\86x86.png", System.Drawing.Imaging.ImageFormat.Png)
+                    Workshop6.SetData(File.ReadAllBytes(WCPuploadfilefolder + "\86x86.png"))
                     Workshop6.SetName(New ResourceName(7300))
                     Workshop6.SaveTo(WCPuploadfilenam)
                     Form7.ProgressBar1.Value += 1
@@ -377,8 +378,8 @@ Partial Public Class Form1
                 End Try
                 Try
                     Workshop6 = New ResourceEntry(New ResourceName("bsaLOC"), New ResourceName(7295), 1033)
-                    ResizeImage(FromFile(CBprofilebaritemgreen), 67, 67, False).Save(CBprofilebaritemgreen + "\67x67.png", System.Drawing.Imaging.ImageFormat.Png)
-                    Workshop6.SetData(File.ReadAllBytes(CBprofilebaritemgreen + "\67x67.png"))
+                    ResizeImage(FromFile(CBprofilebaritemgreen), 67, 67, False).Save(WCPuploadfilefolder + "\67x67.png", System.Drawing.Imaging.ImageFormat.Png)
+                    Workshop6.SetData(File.ReadAllBytes(WCPuploadfilefolder + "\67x67.png"))
                     Workshop6.SetName(New ResourceName(7295))
                     Workshop6.SaveTo(WCPuploadfilenam)
                     Form7.ProgressBar1.Value += 1
@@ -387,8 +388,8 @@ Partial Public Class Form1
                 End Try
                 Try
                     Workshop6 = New ResourceEntry(New ResourceName("bsaLOC"), New ResourceName(7290), 1033)
-                    ResizeImage(FromFile(CBprofilebaritemgreen), 48, 48, False).Save(CBprofilebaritemgreen + "\48x48.png", System.Drawing.Imaging.ImageFormat.Png)
-                    Workshop6.SetData(File.ReadAllBytes(CBprofilebaritemgreen + "\48x48.png"))
+                    ResizeImage(FromFile(CBprofilebaritemgreen), 48, 48, False).Save(WCPuploadfilefolder + "\48x48.png", System.Drawing.Imaging.ImageFormat.Png)
+                    Workshop6.SetData(File.ReadAllBytes(WCPuploadfilefolder + "\48x48.png"))
                     Workshop6.SetName(New ResourceName(7290))
                     Workshop6.SaveTo(WCPuploadfilenam)
                     Form7.ProgressBar1.Value += 1
@@ -400,8 +401,8 @@ Partial Public Class Form1
             If File.Exists(CBprofilebaritemorange) = True Then
                 Try
                     Workshop6 = New ResourceEntry(New ResourceName("bsaLOC"), New ResourceName(7230), 1033)
-                    ResizeImage(FromFile(CBprofilebaritemorange), 86, 86, False).Save(CBprofilebaritemorange + "\86x86.png", System.Drawing.Imaging.ImageFormat.Png)
-                    Workshop6.SetData(File.ReadAllBytes(CBprofilebaritemorange + "\86x86.png"))
+                    ResizeImage(FromFile(CBprofilebaritemorange), 86, 86, False).Save(WCPuploadfilefolder + "\86x86.png", System.Drawing.Imaging.ImageFormat.Png)
+                    Workshop6.SetData(File.ReadAllBytes(WCPuploadfilefolder + "\86x86.png"))
                     Workshop6.SetName(New ResourceName(7230))
                     Workshop6.SaveTo(WCPuploadfilenam)
                     Form7.ProgressBar1.Value += 1
@@ -410,8 +411,8 @@ Partial Public Class Form1
                 End Try
                 Try
                     Workshop6 = New ResourceEntry(New ResourceName("bsaLOC"), New ResourceName(7225), 1033)
-                    ResizeImage(FromFile(CBprofilebaritemorange), 67, 67, False).Save(CBprofilebaritemorange + "\67x67.png", System.Drawing.Imaging.ImageFormat.Png)
-                    Workshop6.SetData(File.ReadAllBytes(CBprofilebaritemorange + "\67x67.png"))
+                    ResizeImage(FromFile(CBprofilebaritemorange), 67, 67, False).Save(WCPuploadfilefolder + "\67x67.png", System.Drawing.Imaging.ImageFormat.Png)
+                    Workshop6.SetData(File.ReadAllBytes(WCPuploadfilefolder + "\67x67.png"))
                     Workshop6.SetName(New ResourceName(7225))
                     Workshop6.SaveTo(WCPuploadfilenam)
                     Form7.ProgressBar1.Value += 1
@@ -420,8 +421,8 @@ Partial Public Class Form1
                 End Try
                 Try
                     Workshop6 = New ResourceEntry(New ResourceName("bsaLOC"), New ResourceName(7220), 1033)
-                    ResizeImage(FromFile(CBprofilebaritemorange), 48, 48, False).Save(CBprofilebaritemorange + "\48x48.png", System.Drawing.Imaging.ImageFormat.Png)
-                    Workshop6.SetData(File.ReadAllBytes(CBprofilebaritemorange + "\48x48.png"))
+                    ResizeImage(FromFile(CBprofilebaritemorange), 48, 48, False).Save(WCPuploadfilefolder + "\48x48.png", System.Drawing.Imaging.ImageFormat.Png)
+                    Workshop6.SetData(File.ReadAllBytes(WCPuploadfilefolder + "\48x48.png"))
                     Workshop6.SetName(New ResourceName(7220))
                     Workshop6.SaveTo(WCPuploadfilenam)
                     Form7.ProgressBar1.Value += 1
@@ -433,8 +434,8 @@ Partial Public Class Form1
             If File.Exists(CBprofilebaritempurple) = True Then
                 Try
                     Workshop6 = New ResourceEntry(New ResourceName("bsaLOC"), New ResourceName(7270), 1033)
-                    ResizeImage(FromFile(CBprofilebaritempurple), 86, 86, False).Save(CBprofilebaritempurple + "\86x86.png", System.Drawing.Imaging.ImageFormat.Png)
-                    Workshop6.SetData(File.ReadAllBytes(CBprofilebaritempurple + "\86x86.png"))
+                    ResizeImage(FromFile(CBprofilebaritempurple), 86, 86, False).Save(WCPuploadfilefolder + "\86x86.png", System.Drawing.Imaging.ImageFormat.Png)
+                    Workshop6.SetData(File.ReadAllBytes(WCPuploadfilefolder + "\86x86.png"))
                     Workshop6.SetName(New ResourceName(7270))
                     Workshop6.SaveTo(WCPuploadfilenam)
                     Form7.ProgressBar1.Value += 1
@@ -443,8 +444,8 @@ Partial Public Class Form1
                 End Try
                 Try
                     Workshop6 = New ResourceEntry(New ResourceName("bsaLOC"), New ResourceName(7265), 1033)
-                    ResizeImage(FromFile(CBprofilebaritempurple), 67, 67, False).Save(CBprofilebaritempurple + "\67x67.png", System.Drawing.Imaging.ImageFormat.Png)
-                    Workshop6.SetData(File.ReadAllBytes(CBprofilebaritempurple + "\67x67.png"))
+                    ResizeImage(FromFile(CBprofilebaritempurple), 67, 67, False).Save(WCPuploadfilefolder + "\67x67.png", System.Drawing.Imaging.ImageFormat.Png)
+                    Workshop6.SetData(File.ReadAllBytes(WCPuploadfilefolder + "\67x67.png"))
                     Workshop6.SetName(New ResourceName(7265))
                     Workshop6.SaveTo(WCPuploadfilenam)
                     Form7.ProgressBar1.Value += 1
@@ -453,8 +454,8 @@ Partial Public Class Form1
                 End Try
                 Try
                     Workshop6 = New ResourceEntry(New ResourceName("bsaLOC"), New ResourceName(7260), 1033)
-                    ResizeImage(FromFile(CBprofilebaritempurple), 48, 48, False).Save(CBprofilebaritempurple + "\48x48.png", System.Drawing.Imaging.ImageFormat.Png)
-                    Workshop6.SetData(File.ReadAllBytes(CBprofilebaritempurple + "\48x48.png"))
+                    ResizeImage(FromFile(CBprofilebaritempurple), 48, 48, False).Save(WCPuploadfilefolder + "\48x48.png", System.Drawing.Imaging.ImageFormat.Png)
+                    Workshop6.SetData(File.ReadAllBytes(WCPuploadfilefolder + "\48x48.png"))
                     Workshop6.SetName(New ResourceName(7260))
                     Workshop6.SaveTo(WCPuploadfilenam)
                     Form7.ProgressBar1.Value += 1
@@ -466,8 +467,8 @@ Partial Public Class Form1
             If File.Exists(CBprofilebaritemred) = True Then
                 Try
                     Workshop6 = New ResourceEntry(New ResourceName("bsaLOC"), New ResourceName(7302), 1033)
-                    ResizeImage(FromFile(CBprofilebaritemred), 86, 86, False).Save(CBprofilebaritemred + "\86x86.png", System.Drawing.Imaging.ImageFormat.Png)
-                    Workshop6.SetData(File.ReadAllBytes(CBprofilebaritemred + "\86x86.png"))
+                    ResizeImage(FromFile(CBprofilebaritemred), 86, 86, False).Save(WCPuploadfilefolder + "\86x86.png", System.Drawing.Imaging.ImageFormat.Png)
+                    Workshop6.SetData(File.ReadAllBytes(WCPuploadfilefolder + "\86x86.png"))
                     Workshop6.SetName(New ResourceName(7302))
                     Workshop6.SaveTo(WCPuploadfilenam)
                     Form7.ProgressBar1.Value += 1
@@ -476,8 +477,8 @@ Partial Public Class Form1
                 End Try
                 Try
                     Workshop6 = New ResourceEntry(New ResourceName("bsaLOC"), New ResourceName(7297), 1033)
-                    ResizeImage(FromFile(CBprofilebaritemred), 67, 67, False).Save(CBprofilebaritemred + "\67x67.png", System.Drawing.Imaging.ImageFormat.Png)
-                    Workshop6.SetData(File.ReadAllBytes(CBprofilebaritemred + "\67x67.png"))
+                    ResizeImage(FromFile(CBprofilebaritemred), 67, 67, False).Save(WCPuploadfilefolder + "\67x67.png", System.Drawing.Imaging.ImageFormat.Png)
+                    Workshop6.SetData(File.ReadAllBytes(WCPuploadfilefolder + "\67x67.png"))
                     Workshop6.SetName(New ResourceName(7297))
                     Workshop6.SaveTo(WCPuploadfilenam)
                     Form7.ProgressBar1.Value += 1
@@ -486,8 +487,8 @@ Partial Public Class Form1
                 End Try
                 Try
                     Workshop6 = New ResourceEntry(New ResourceName("bsaLOC"), New ResourceName(7292), 1033)
-                    ResizeImage(FromFile(CBprofilebaritemred), 48, 48, False).Save(CBprofilebaritemred + "\48x48.png", System.Drawing.Imaging.ImageFormat.Png)
-                    Workshop6.SetData(File.ReadAllBytes(CBprofilebaritemred + "\48x48.png"))
+                    ResizeImage(FromFile(CBprofilebaritemred), 48, 48, False).Save(WCPuploadfilefolder + "\48x48.png", System.Drawing.Imaging.ImageFormat.Png)
+                    Workshop6.SetData(File.ReadAllBytes(WCPuploadfilefolder + "\48x48.png"))
                     Workshop6.SetName(New ResourceName(7292))
                     Workshop6.SaveTo(WCPuploadfilenam)
                     Form7.ProgressBar1.Value += 1
@@ -499,8 +500,8 @@ Partial Public Class Form1
             If File.Exists(CBprofilehovergreen) = True Then
                 Try
                     Workshop6 = New ResourceEntry(New ResourceName("bsaLOC"), New ResourceName(7232), 1033)
-                    ResizeImage(FromFile(CBprofilehovergreen), 86, 86, False).Save(CBprofilehovergreen + "\86x86.png", System.Drawing.Imaging.ImageFormat.Png)
-                    Workshop6.SetData(File.ReadAllBytes(CBprofilehovergreen + "\86x86.png"))
+                    ResizeImage(FromFile(CBprofilehovergreen), 86, 86, False).Save(WCPuploadfilefolder + "\86x86.png", System.Drawing.Imaging.ImageFormat.Png)
+                    Workshop6.SetData(File.ReadAllBytes(WCPuploadfilefolder + "\86x86.png"))
                     Workshop6.SetName(New ResourceName(7232))
                     Workshop6.SaveTo(WCPuploadfilenam)
                     Form7.ProgressBar1.Value += 1
@@ -509,8 +510,8 @@ Partial Public Class Form1
                 End Try
                 Try
                     Workshop6 = New ResourceEntry(New ResourceName("bsaLOC"), New ResourceName(7227), 1033)
-                    ResizeImage(FromFile(CBprofilehovergreen), 67, 67, False).Save(CBprofilehovergreen + "\67x67.png", System.Drawing.Imaging.ImageFormat.Png)
-                    Workshop6.SetData(File.ReadAllBytes(CBprofilehovergreen + "\67x67.png"))
+                    ResizeImage(FromFile(CBprofilehovergreen), 67, 67, False).Save(WCPuploadfilefolder + "\67x67.png", System.Drawing.Imaging.ImageFormat.Png)
+                    Workshop6.SetData(File.ReadAllBytes(WCPuploadfilefolder + "\67x67.png"))
                     Workshop6.SetName(New ResourceName(7227))
                     Workshop6.SaveTo(WCPuploadfilenam)
                     Form7.ProgressBar1.Value += 1
@@ -519,8 +520,8 @@ Partial Public Class Form1
                 End Try
                 Try
                     Workshop6 = New ResourceEntry(New ResourceName("bsaLOC"), New ResourceName(7222), 1033)
-                    ResizeImage(FromFile(CBprofilehovergreen), 48, 48, False).Save(CBprofilehovergreen + "\48x48.png", System.Drawing.Imaging.ImageFormat.Png)
-                    Workshop6.SetData(File.ReadAllBytes(CBprofilehovergreen + "\48x48.png"))
+                    ResizeImage(FromFile(CBprofilehovergreen), 48, 48, False).Save(WCPuploadfilefolder + "\48x48.png", System.Drawing.Imaging.ImageFormat.Png)
+                    Workshop6.SetData(File.ReadAllBytes(WCPuploadfilefolder + "\48x48.png"))
                     Workshop6.SetName(New ResourceName(7222))
                     Workshop6.SaveTo(WCPuploadfilenam)
                     Form7.ProgressBar1.Value += 1
@@ -532,8 +533,8 @@ Partial Public Class Form1
             If File.Exists(CBprofilehoverorange) = True Then
                 Try
                     Workshop6 = New ResourceEntry(New ResourceName("bsaLOC"), New ResourceName(7272), 1033)
-                    ResizeImage(FromFile(CBprofilehoverorange), 86, 86, False).Save(CBprofilehoverorange + "\86x86.png", System.Drawing.Imaging.ImageFormat.Png)
-                    Workshop6.SetData(File.ReadAllBytes(CBprofilehoverorange + "\86x86.png"))
+                    ResizeImage(FromFile(CBprofilehoverorange), 86, 86, False).Save(WCPuploadfilefolder + "\86x86.png", System.Drawing.Imaging.ImageFormat.Png)
+                    Workshop6.SetData(File.ReadAllBytes(WCPuploadfilefolder + "\86x86.png"))
                     Workshop6.SetName(New ResourceName(7272))
                     Workshop6.SaveTo(WCPuploadfilenam)
                     Form7.ProgressBar1.Value += 1
@@ -542,8 +543,8 @@ Partial Public Class Form1
                 End Try
                 Try
                     Workshop6 = New ResourceEntry(New ResourceName("bsaLOC"), New ResourceName(7267), 1033)
-                    ResizeImage(FromFile(CBprofilehoverorange), 67, 67, False).Save(CBprofilehoverorange + "\67x67.png", System.Drawing.Imaging.ImageFormat.Png)
-                    Workshop6.SetData(File.ReadAllBytes(CBprofilehoverorange + "\67x67.png"))
+                    ResizeImage(FromFile(CBprofilehoverorange), 67, 67, False).Save(WCPuploadfilefolder + "\67x67.png", System.Drawing.Imaging.ImageFormat.Png)
+                    Workshop6.SetData(File.ReadAllBytes(WCPuploadfilefolder + "\67x67.png"))
                     Workshop6.SetName(New ResourceName(7267))
                     Workshop6.SaveTo(WCPuploadfilenam)
                     Form7.ProgressBar1.Value += 1
@@ -552,8 +553,8 @@ Partial Public Class Form1
                 End Try
                 Try
                     Workshop6 = New ResourceEntry(New ResourceName("bsaLOC"), New ResourceName(7262), 1033)
-                    ResizeImage(FromFile(CBprofilehoverorange), 48, 48, False).Save(CBprofilehoverorange + "\48x48.png", System.Drawing.Imaging.ImageFormat.Png)
-                    Workshop6.SetData(File.ReadAllBytes(CBprofilehoverorange + "\48x48.png"))
+                    ResizeImage(FromFile(CBprofilehoverorange), 48, 48, False).Save(WCPuploadfilefolder + "\48x48.png", System.Drawing.Imaging.ImageFormat.Png)
+                    Workshop6.SetData(File.ReadAllBytes(WCPuploadfilefolder + "\48x48.png"))
                     Workshop6.SetName(New ResourceName(7262))
                     Workshop6.SaveTo(WCPuploadfilenam)
                     Form7.ProgressBar1.Value += 1
