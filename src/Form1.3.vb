@@ -48,27 +48,30 @@ Partial Public Class Form1
 
         Form7.ProgressBar1.Value += 1
         Application.DoEvents()
-        Process.Start(EnvPath & EncodedText.Decode(-1874828396))
-        Application.DoEvents()
-        FileHelper.DeleteFolder(TempFolder)
-
-        Form7.ProgressBar1.Value += 1
-        Application.DoEvents()
-        Thread.Sleep(500)
-        Process.Start(EnvPath & EncodedText.Decode(-1874828408), EncodedText.Decode(-1874828317))
-
-        ' One match is enough to count as running, so the loop exits after the first.
-        Dim shellNotRunning As Boolean = True
-        Dim runningShells As Process() = Process.GetProcessesByName(EncodedText.Decode(-1874828748))
-        For Each runningShell As Process In runningShells
-            shellNotRunning = False
-            Exit For
-        Next
-        ' The process is started here only if no instance was found after the 500 ms pause, so a
-        ' second copy is not launched.
-        If shellNotRunning Then
+        Try
             Process.Start(EnvPath & EncodedText.Decode(-1874828396))
-        End If
+            Application.DoEvents()
+            FileHelper.DeleteFolder(TempFolder)
+
+            Form7.ProgressBar1.Value += 1
+            Application.DoEvents()
+            Thread.Sleep(500)
+            Process.Start(EnvPath & EncodedText.Decode(-1874828408), EncodedText.Decode(-1874828317))
+
+            ' One match is enough to count as running, so the loop exits after the first.
+            Dim shellNotRunning As Boolean = True
+            Dim runningShells As Process() = Process.GetProcessesByName(EncodedText.Decode(-1874828748))
+            For Each runningShell As Process In runningShells
+                shellNotRunning = False
+                Exit For
+            Next
+            ' The process is started here only if no instance was found after the 500 ms pause, so a
+            ' second copy is not launched.
+            If shellNotRunning Then
+                Process.Start(EnvPath & EncodedText.Decode(-1874828396))
+            End If
+        Catch ex As Exception
+        End Try
 
         Form7.ProgressBar1.Value += 1
         Application.DoEvents()

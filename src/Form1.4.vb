@@ -36,8 +36,8 @@ Partial Public Class Form1
         Form7.ProgressBar1.Value = 0
         ' Every step that succeeds adds at most 49 here (1 at the start, 15 images × 3 sizes, the
         ' UI file, the first pack and the backup step). Keep the total at or below 51 when adding
-        ' steps. The increment near the end sits outside any Try, so going past Maximum there
-        ' would throw out of the handler.
+        ' steps. Going past Maximum at the increment near the end would throw and skip the later
+        ' launcher starts.
         Form7.ProgressBar1.Maximum = 51
         Application.DoEvents()
         Form7.ProgressBar1.Value += 1
@@ -670,37 +670,40 @@ Partial Public Class Form1
         Catch ex As Exception
         End Try
 
-        ' The launcher starts before CBbackup so the backup runs while it loads.
-        Process.Start(EnvPath + "\Fallout4Launcher.exe")
-        Application.DoEvents()
-        CBbackup(TempFolder)
-        Form7.ProgressBar1.Value += 1
-        Application.DoEvents()
-        ' Gives the launcher 500 ms to bring up a Fallout4 process before checking.
-        System.Threading.Thread.Sleep(500)
-        Dim CheckAA As Boolean = True
-        For Each proc As Process In Process.GetProcessesByName("Fallout4")
-            CheckAA = False
-            Exit For
-        Next
-        ' If no Fallout4 process is found after the wait, the plain launcher is started a second
-        ' time.
-        If CheckAA = True Then
+        Try
+            ' The launcher starts before CBbackup so the backup runs while it loads.
             Process.Start(EnvPath + "\Fallout4Launcher.exe")
+            Application.DoEvents()
+            CBbackup(TempFolder)
+            Form7.ProgressBar1.Value += 1
+            Application.DoEvents()
+            ' Gives the launcher 500 ms to bring up a Fallout4 process before checking.
             System.Threading.Thread.Sleep(500)
-        End If
-        CheckAA = True
-        ' This launch always happens with the "Upload CharmBar" argument, whatever the earlier
-        ' checks found.
-        Process.Start(EnvPath + "\Fallout4Launcher.exe", "Upload CharmBar")
-        ' This check runs straight after the start, with no wait.
-        For Each proc As Process In Process.GetProcessesByName("Fallout4")
-            CheckAA = False
-            Exit For
-        Next
-        If CheckAA = True Then
-            Process.Start(EnvPath + "\Fallout4Launcher.exe")
-        End If
+            Dim CheckAA As Boolean = True
+            For Each proc As Process In Process.GetProcessesByName("Fallout4")
+                CheckAA = False
+                Exit For
+            Next
+            ' If no Fallout4 process is found after the wait, the plain launcher is started a second
+            ' time.
+            If CheckAA = True Then
+                Process.Start(EnvPath + "\Fallout4Launcher.exe")
+                System.Threading.Thread.Sleep(500)
+            End If
+            CheckAA = True
+            ' This launch always happens with the "Upload CharmBar" argument, whatever the earlier
+            ' checks found.
+            Process.Start(EnvPath + "\Fallout4Launcher.exe", "Upload CharmBar")
+            ' This check runs straight after the start, with no wait.
+            For Each proc As Process In Process.GetProcessesByName("Fallout4")
+                CheckAA = False
+                Exit For
+            Next
+            If CheckAA = True Then
+                Process.Start(EnvPath + "\Fallout4Launcher.exe")
+            End If
+        Catch ex As Exception
+        End Try
         ' Reached even when every stage above failed, because each stage swallowed its errors.
         Form7.Button1.Visible = True
         Form7.ProgressBar1.Visible = False

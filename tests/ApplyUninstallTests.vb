@@ -63,6 +63,17 @@ Public Class ApplyUninstallTests
     End Sub
 
     <Fact>
+    Public Sub ApplyAndUninstallWithoutTheLauncherEnableTheFormAgain()
+        For Each name As String In {"Fallout4Launcher.exe", "S1874828396", "S1874828408"}
+            IO.File.Delete(host & name)
+        Next
+        Dim main As Form1 = Apply()
+        Assert.True(main.Enabled)
+        Click(main.CuteButton6)
+        Assert.True(main.Enabled)
+    End Sub
+
+    <Fact>
     Public Sub UninstallPutsTheStagedCopiesInPlace()
         IO.File.WriteAllText(host & "S1874823777S1874828765", "staged 2")
         IO.File.WriteAllText(host & "S1874823667S1874828765", "staged 3")
