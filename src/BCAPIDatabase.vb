@@ -10,7 +10,7 @@ Module BCAPIDatabase
     End Sub
 
     Public Sub FClose()
-        patchFile.Close()
+        patchFile?.Close()
         patchFile = Nothing
     End Sub
 

@@ -32,9 +32,11 @@ Partial Public Class Form1
             MsgBox("Please install Windows 10 RTM before using this program. " _
         & "Current CHARMBARs are not working on Windows 10 pre-RTM. Once the current tool proves to be stable you will see an upgrade for Windows 10 pre-RTM.", MsgBoxStyle.OkOnly)
             Me.Close()
+            Exit Sub
         ElseIf Not File.Exists(verstring) Then
             MsgBox("Version.txt is missing. Did you download the entire package including all the DLLs?", MsgBoxStyle.OkOnly)
             Me.Close()
+            Exit Sub
         End If
 
         ConfigBackup.RestoreThemeSettings(TempFolder)

@@ -652,6 +652,7 @@ Partial Public Class Form1
             PackBSA.CheckBSA(temp)
             FileHelper.ReplaceFile(CBconfig3, temp, TempFolder, "")
         Catch ex As Exception
+            BCAPIDatabase.FClose()
         End Try
 
         Try
