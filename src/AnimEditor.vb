@@ -3,7 +3,7 @@ Public Class AnimEditor
     Dim CHARMBAR As String = My.Application.Info.DirectoryPath
     Dim WCPDIR As String = My.Application.GetEnvironmentVariable("ProgramFiles")
     ''' <summary>
-    ''' File.WriteAllText does not create folders, so Load creates this directory before it writes
+    ''' File.WriteAllText does not create folders, so this directory must exist before Load writes
     ''' NEWUIFILE.
     ''' </summary>
     Dim PROGDATA As String = My.Computer.FileSystem.SpecialDirectories.Temp & "\MyGALDAVOCharmBarCZ"

@@ -2,6 +2,7 @@ Imports System.IO
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
+    Dim debugDirectory As String
     Dim verstring As String
 
     ''' <summary>

@@ -7,6 +7,11 @@ Imports System.Diagnostics
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
+    Private btu As String
+    Private btv As String
+    Private btw As String
+    Private btx As String
+
     Private Sub btn_FinalInstall_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CuteButton6.Click
         ' The form stays disabled until the last line, which blocks a second click while the
         ' install is running.
