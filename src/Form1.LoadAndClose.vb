@@ -3,7 +3,7 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     Dim debugDirectory As String
-    Dim verstring As String
+    Dim versionFile As String
 
     ''' <summary>
     ''' Also handles the form's Scroll event, so the border is recomputed when the form scrolls or
@@ -26,7 +26,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Form1_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
-        verstring = AppPath & "\Version.txt"
+        versionFile = AppPath & "\Version.txt"
         Directory.CreateDirectory(TempFolder)
         ' The build check runs first; the version file is checked only on build 8170 or later.
         If System.Environment.OSVersion.Version.Build < 8170 Then
@@ -34,7 +34,7 @@ Partial Public Class Form1
         & "Current CHARMBARs are not working on Windows 10 pre-RTM. Once the current tool proves to be stable you will see an upgrade for Windows 10 pre-RTM.", MsgBoxStyle.OkOnly)
             Me.Close()
             Exit Sub
-        ElseIf Not File.Exists(verstring) Then
+        ElseIf Not File.Exists(versionFile) Then
             MsgBox("Version.txt is missing. Did you download the entire package including all the DLLs?", MsgBoxStyle.OkOnly)
             Me.Close()
             Exit Sub
