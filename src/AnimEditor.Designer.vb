@@ -26,8 +26,8 @@ Partial Class AnimEditor
         Dim ColorsArray2 As Blend = New My_GALDAVO_CharmBar_Customizer.Blend()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(AnimEditor))
         Me.FastColoredTextBox1 = New My_GALDAVO_CharmBar_Customizer.FastColoredTextBoxNS.FastColoredTextBox()
-        Me.GLabel7 = New My_GALDAVO_CharmBar_Customizer.CuteButton()
-        Me.GLabel4 = New My_GALDAVO_CharmBar_Customizer.CuteButton()
+        Me.CuteButton1 = New My_GALDAVO_CharmBar_Customizer.CuteButton()
+        Me.CuteButton2 = New My_GALDAVO_CharmBar_Customizer.CuteButton()
         Me.SuspendLayout()
         '
         'FastColoredTextBox1
@@ -48,54 +48,54 @@ Partial Class AnimEditor
         Me.FastColoredTextBox1.Size = New System.Drawing.Size(772, 432)
         Me.FastColoredTextBox1.TabIndex = 1
         '
-        'GLabel7
+        'CuteButton1
         '
-        Me.GLabel7.BackColor = System.Drawing.Color.Transparent
-        Me.GLabel7.ShowBorder = True
-        Me.GLabel7.BorderColor = System.Drawing.Color.White
-        Me.GLabel7.Bend = 1.0!
-        Me.GLabel7.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.GLabel7.BlendType = My_GALDAVO_CharmBar_Customizer.CuteButton.BlendTypes.Linear
-        Me.GLabel7.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.BackwardDiagonal
-        Me.GLabel7.Font = New System.Drawing.Font("Ubuntu", 14.25!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GLabel7.ForeColor = System.Drawing.Color.MediumBlue
+        Me.CuteButton1.BackColor = System.Drawing.Color.Transparent
+        Me.CuteButton1.ShowBorder = True
+        Me.CuteButton1.BorderColor = System.Drawing.Color.White
+        Me.CuteButton1.Bend = 1.0!
+        Me.CuteButton1.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.CuteButton1.BlendType = My_GALDAVO_CharmBar_Customizer.CuteButton.BlendTypes.Linear
+        Me.CuteButton1.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.BackwardDiagonal
+        Me.CuteButton1.Font = New System.Drawing.Font("Ubuntu", 14.25!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.CuteButton1.ForeColor = System.Drawing.Color.MediumBlue
         ColorsArray1.Colors = New System.Drawing.Color() {System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer)), System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer)), System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))}
         ColorsArray1.Positions = New Single(2) {0!, 0.5!, 1.0!}
-        Me.GLabel7.ColorFill = ColorsArray1
-        Me.GLabel7.ShadowDepth = 12
-        Me.GLabel7.ShadowColor = System.Drawing.Color.White
-        Me.GLabel7.Location = New System.Drawing.Point(248, 509)
-        Me.GLabel7.Glow = True
-        Me.GLabel7.GlowColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.GLabel7.Name = "GLabel7"
-        Me.GLabel7.Rounding = 25
-        Me.GLabel7.Size = New System.Drawing.Size(284, 46)
-        Me.GLabel7.TabIndex = 54
-        Me.GLabel7.Text = "SAVE THIS ANIM"
-        Me.GLabel7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.CuteButton1.ColorFill = ColorsArray1
+        Me.CuteButton1.ShadowDepth = 12
+        Me.CuteButton1.ShadowColor = System.Drawing.Color.White
+        Me.CuteButton1.Location = New System.Drawing.Point(248, 509)
+        Me.CuteButton1.Glow = True
+        Me.CuteButton1.GlowColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.CuteButton1.Name = "CuteButton1"
+        Me.CuteButton1.Rounding = 25
+        Me.CuteButton1.Size = New System.Drawing.Size(284, 46)
+        Me.CuteButton1.TabIndex = 54
+        Me.CuteButton1.Text = "SAVE THIS ANIM"
+        Me.CuteButton1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'GLabel4
+        'CuteButton2
         '
-        Me.GLabel4.BackColor = System.Drawing.Color.Transparent
-        Me.GLabel4.Bend = 1.0!
-        Me.GLabel4.Dock = System.Windows.Forms.DockStyle.Top
-        Me.GLabel4.BlendType = My_GALDAVO_CharmBar_Customizer.CuteButton.BlendTypes.Linear
-        Me.GLabel4.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.BackwardDiagonal
-        Me.GLabel4.Font = New System.Drawing.Font("Ubuntu", 32.25!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GLabel4.ForeColor = System.Drawing.Color.MediumBlue
+        Me.CuteButton2.BackColor = System.Drawing.Color.Transparent
+        Me.CuteButton2.Bend = 1.0!
+        Me.CuteButton2.Dock = System.Windows.Forms.DockStyle.Top
+        Me.CuteButton2.BlendType = My_GALDAVO_CharmBar_Customizer.CuteButton.BlendTypes.Linear
+        Me.CuteButton2.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.BackwardDiagonal
+        Me.CuteButton2.Font = New System.Drawing.Font("Ubuntu", 32.25!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.CuteButton2.ForeColor = System.Drawing.Color.MediumBlue
         ColorsArray2.Colors = New System.Drawing.Color() {System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(255, Byte), Integer)), System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer)), System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))}
         ColorsArray2.Positions = New Single(2) {0!, 0.5!, 1.0!}
-        Me.GLabel4.ColorFill = ColorsArray2
-        Me.GLabel4.ShadowDepth = 18
-        Me.GLabel4.ShadowColor = System.Drawing.Color.White
-        Me.GLabel4.Location = New System.Drawing.Point(0, 0)
-        Me.GLabel4.Glow = False
-        Me.GLabel4.Name = "GLabel4"
-        Me.GLabel4.Rounding = 25
-        Me.GLabel4.Size = New System.Drawing.Size(784, 68)
-        Me.GLabel4.TabIndex = 58
-        Me.GLabel4.Text = "SAVE ANIM"
-        Me.GLabel4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.CuteButton2.ColorFill = ColorsArray2
+        Me.CuteButton2.ShadowDepth = 18
+        Me.CuteButton2.ShadowColor = System.Drawing.Color.White
+        Me.CuteButton2.Location = New System.Drawing.Point(0, 0)
+        Me.CuteButton2.Glow = False
+        Me.CuteButton2.Name = "CuteButton2"
+        Me.CuteButton2.Rounding = 25
+        Me.CuteButton2.Size = New System.Drawing.Size(784, 68)
+        Me.CuteButton2.TabIndex = 58
+        Me.CuteButton2.Text = "SAVE ANIM"
+        Me.CuteButton2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'AnimEditor
         '
@@ -103,9 +103,9 @@ Partial Class AnimEditor
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.Black
         Me.ClientSize = New System.Drawing.Size(784, 561)
-        Me.Controls.Add(Me.GLabel4)
+        Me.Controls.Add(Me.CuteButton2)
         Me.Controls.Add(Me.FastColoredTextBox1)
-        Me.Controls.Add(Me.GLabel7)
+        Me.Controls.Add(Me.CuteButton1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.Fixed3D
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.MaximizeBox = False
@@ -116,6 +116,6 @@ Partial Class AnimEditor
 
     End Sub
     Friend WithEvents FastColoredTextBox1 As My_GALDAVO_CharmBar_Customizer.FastColoredTextBoxNS.FastColoredTextBox
-    Friend WithEvents GLabel7 As My_GALDAVO_CharmBar_Customizer.CuteButton
-    Friend WithEvents GLabel4 As My_GALDAVO_CharmBar_Customizer.CuteButton
+    Friend WithEvents CuteButton1 As My_GALDAVO_CharmBar_Customizer.CuteButton
+    Friend WithEvents CuteButton2 As My_GALDAVO_CharmBar_Customizer.CuteButton
 End Class

@@ -46,24 +46,24 @@ Public Class AnimEditor
         ' Assigning Text above raises TextChanged, which sets CHANGESMADE, so the flag is cleared
         ' only after the text is loaded.
         CHANGESMADE = False
-        GLabel7.Text = "SAVE THIS ANIM"
+        CuteButton1.Text = "SAVE THIS ANIM"
     End Sub
 
 
-    Private Sub GLabel7_Click(sender As Object, e As EventArgs) Handles GLabel7.Click
+    Private Sub CuteButton1_Click(sender As Object, e As EventArgs) Handles CuteButton1.Click
         Me.Enabled = False
         ' Each save takes a fresh name and leaves earlier files in place; Form1.UIfile then points
         ' at the newest one.
         NEWUIFILE = PROGDATA & "\CharmBarUI2" & Now.TimeOfDay.ToString.Replace(":", "").Replace(".", "") & ".xml"
         File.WriteAllText(NEWUIFILE, FastColoredTextBox1.Text)
         Form1.UIfile = NEWUIFILE
-        GLabel7.Text = "SAVED MODIFIED ANIM"
+        CuteButton1.Text = "SAVED MODIFIED ANIM"
         CHANGESMADE = False
         Me.Enabled = True
     End Sub
 
     Private Sub FastColoredTextBox1_TextChanged(sender As Object, e As EventArgs) Handles FastColoredTextBox1.TextChanged
         CHANGESMADE = True
-        GLabel7.Text = "SAVE THIS ANIM"
+        CuteButton1.Text = "SAVE THIS ANIM"
     End Sub
 End Class

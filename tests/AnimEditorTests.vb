@@ -25,12 +25,12 @@ Public Class AnimEditorTests
         Dim product As New ResourceEntry(New ResourceName("GALDAVO System"), New ResourceName(7001), 1033)
         product.Make(Path.Combine(Environment.GetEnvironmentVariable("ProgramFiles"), "CharmBarCZ.zip"))
         Assert.Equal(Text.Encoding.UTF8.GetString(product.GetBytes()), Editor.FastColoredTextBox1.Text)
-        Assert.Equal("SAVE THIS ANIM", Editor.GLabel7.Text)
+        Assert.Equal("SAVE THIS ANIM", Editor.CuteButton1.Text)
         Assert.False(main.Enabled)
 
         Editor.FastColoredTextBox1.Text = "<CharmBar Saved=""1"" />"
-        Click(Editor.GLabel7)
-        Assert.Equal("SAVED MODIFIED ANIM", Editor.GLabel7.Text)
+        Click(Editor.CuteButton1)
+        Assert.Equal("SAVED MODIFIED ANIM", Editor.CuteButton1.Text)
         Assert.StartsWith(Path.GetTempPath() & "MyGALDAVOCharmBarCZ/CharmBarUI2", Form1.UIfile.Replace("\", "/"))
         Assert.Equal("<CharmBar Saved=""1"" />", IO.File.ReadAllText(Form1.UIfile))
         Editor.Close()
@@ -43,7 +43,7 @@ Public Class AnimEditorTests
         Assert.False(CBool(changesMade.GetValue(Editor)))
         Editor.FastColoredTextBox1.AppendText(" ")
         Assert.True(CBool(changesMade.GetValue(Editor)))
-        Click(Editor.GLabel7)
+        Click(Editor.CuteButton1)
         Assert.False(CBool(changesMade.GetValue(Editor)))
     End Sub
 End Class
